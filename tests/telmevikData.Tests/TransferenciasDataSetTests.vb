@@ -38,14 +38,13 @@ Public Class TransferenciasDataSetTests
         Assert.Throws(Of ConstraintException)(Sub() tabla.AddTransferenciasRow(repetida))
         Assert.Equal(2, tabla.Count)
 
-        Dim sinNumero = tabla.NewTransferenciasRow()
-        sinNumero.Id = Guid.NewGuid()
-        sinNumero.SucursalId = 1
-        Assert.Throws(Of NoNullAllowedException)(Sub() tabla.AddTransferenciasRow(sinNumero))
-        Dim sinSucursal = tabla.NewTransferenciasRow()
-        sinSucursal.Id = Guid.NewGuid()
-        sinSucursal.Numero = 13
-        Assert.Throws(Of NoNullAllowedException)(Sub() tabla.AddTransferenciasRow(sinSucursal))
+        For Each requerida In {"Id", "SucursalId", "Numero"}
+            Dim incompleta = tabla.NewTransferenciasRow()
+            If requerida <> "Id" Then incompleta.Id = Guid.NewGuid()
+            If requerida <> "SucursalId" Then incompleta.SucursalId = 1
+            If requerida <> "Numero" Then incompleta.Numero = 13
+            Assert.Throws(Of NoNullAllowedException)(Sub() tabla.AddTransferenciasRow(incompleta))
+        Next
         Assert.Equal(2, tabla.Count)
     End Sub
 
